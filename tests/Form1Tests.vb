@@ -46,9 +46,9 @@ Public Class Form1Tests
         Using form As New 心理測驗.Form1()
             form.Show()
             Assert.Null(Press(form, "Button1"))
-            For Each pick In {"A", "B", "C", "D"}
-                Find(Of RadioButton)(form, "RadioButton" & (Asc(pick) - Asc("A") + 1)).Checked = True
-                Assert.StartsWith("選" & pick & "的人", Press(form, "Button1"))
+            For i = 1 To 4
+                Find(Of RadioButton)(form, "RadioButton" & i).Checked = True
+                Assert.StartsWith("選" & "ABCD"(i - 1) & "的人", Press(form, "Button1"))
             Next
         End Using
     End Sub
