@@ -4,6 +4,8 @@ Public Class Form1
     ''' it.
     ''' </summary>
     Dim score As Integer = 0
+    ' What each submit button last added to score; submitting a tab again takes it back out first.
+    Dim added2, added3, added4 As Integer
     ''' <summary>
     ''' Shows the reading for the chosen wall picture; with no option picked, nothing is shown.
     ''' </summary>
@@ -23,9 +25,11 @@ Public Class Form1
 
     ''' <summary>
     ''' Each question is a GroupBox pair, so at most one of 是 and 否 is checked and a question adds
-    ''' its points once per click.
+    ''' its points once.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        score = score - added2
+        Dim before As Integer = score
         If RadioButton5.Checked Then
             score = score + 1
         End If
@@ -72,6 +76,8 @@ Public Class Form1
             score = score + 1
         End If
 
+        added2 = score - before
+
         MsgBox("請選擇下一個分頁(由7~13題)", MsgBoxStyle.OkOnly, Title:=Nothing)
     End Sub
 
@@ -80,6 +86,8 @@ Public Class Form1
     ''' 1 and 否 adds 2.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        score = score - added3
+        Dim before As Integer = score
         If RadioButton18.Checked Then
             score = score + 2
         End If
@@ -136,6 +144,8 @@ Public Class Form1
             score = score + 2
         End If
 
+        added3 = score - before
+
         MsgBox("請選擇下個分頁(由14~20題)", MsgBoxStyle.OkOnly, Title:=Nothing)
     End Sub
 
@@ -143,6 +153,8 @@ Public Class Form1
     ''' Answering 是 to all seven questions here adds 1+2+0+1+0+2+2 = 8.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        score = score - added4
+        Dim before As Integer = score
         If RadioButton34.Checked Then
             score = score + 1
 
@@ -198,6 +210,8 @@ Public Class Form1
         If RadioButton45.Checked Then
             score = score + 0
         End If
+
+        added4 = score - before
 
         ' The total includes points from Button2 and Button3, so it is only complete after all
         ' three tabs are submitted.

@@ -62,8 +62,12 @@ Public Class Form1Tests
                 Find(Of RadioButton)(form, name).Checked = True
             Next
             Assert.Equal("請選擇下一個分頁(由7~13題)", Press(form, "Button2"))
+            Press(form, "Button2")
             Assert.Equal("請選擇下個分頁(由14~20題)", Press(form, "Button3"))
             Assert.Equal("得出你的分數是:10    可到結果頁查看結果", Press(form, "Button4"))
+            ' Resubmitting a tab after changing an answer replaces its points: 十六 否 adds 2 where 是 added 0.
+            Find(Of RadioButton)(form, "RadioButton37").Checked = True
+            Assert.Equal("得出你的分數是:12    可到結果頁查看結果", Press(form, "Button4"))
         End Using
     End Sub
 
